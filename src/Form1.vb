@@ -140,43 +140,43 @@ Public Class Form1
             TextBox2.Text = "Gentleness, patience, and self-confidence will serve you better than rushing. You have the ability to face this situation calmly, even if it feels difficult."
         ElseIf nbr2 = 10 Then
             Présent.Image = My.Resources._9
-            TextBox2.Text = "Gentleness, patience, and self-confidence will serve you better than rushing. You have the ability to face this situation calmly, even if it feels difficult."
+            TextBox2.Text = "You may benefit from slowing down and taking some distance before choosing your next step. A little reflection could help you recognize what truly matters to you."
         ElseIf nbr2 = 11 Then
             Présent.Image = My.Resources._10
-            TextBox2.Text = "You may benefit from slowing down and taking some distance before choosing your next step. A little reflection could help you recognize what truly matters to you."
+            TextBox2.Text = "Circumstances may be changing around you. Stay flexible and attentive; a new door may open, though you may need to adjust your plans to walk through it."
         ElseIf nbr2 = 12 Then
             Présent.Image = My.Resources._11
-            TextBox2.Text = "Circumstances may be changing around you. Stay flexible and attentive; a new door may open, though you may need to adjust your plans to walk through it."
+            TextBox2.Text = "A situation calls for a fair and balanced point of view. Consider the facts, everyone’s responsibilities, and the possible consequences before making a decision."
         ElseIf nbr2 = 13 Then
             Présent.Image = My.Resources._12
-            TextBox2.Text = "A situation calls for a fair and balanced point of view. Consider the facts, everyone’s responsibilities, and the possible consequences before making a decision."
+            TextBox2.Text = "If you feel stuck, try approaching the situation from a different angle. A thoughtful pause may help you notice a solution you had not seen before."
         ElseIf nbr2 = 14 Then
             Présent.Image = My.Resources._13
-            TextBox2.Text = "If you feel stuck, try approaching the situation from a different angle. A thoughtful pause may help you notice a solution you had not seen before."
+            TextBox2.Text = "You may be going through a period of transition. By letting go of what no longer belongs, you can give your energy to what is beginning to grow."
         ElseIf nbr2 = 15 Then
             Présent.Image = My.Resources._14
-            TextBox2.Text = "You may be going through a period of transition. By letting go of what no longer belongs, you can give your energy to what is beginning to grow."
+            TextBox2.Text = "Look for a healthy balance between your needs and those of others. By acting patiently instead of rushing, you can improve the situation one step at a time."
         ElseIf nbr2 = 16 Then
             Présent.Image = My.Resources._15
-            TextBox2.Text = "Look for a healthy balance between your needs and those of others. By acting patiently instead of rushing, you can improve the situation one step at a time."
+            TextBox2.Text = "Ask yourself what is holding you back or leading you to act against your own needs. Looking at the situation honestly can help you gradually take control of your choices."
         ElseIf nbr2 = 17 Then
             Présent.Image = My.Resources._16
-            TextBox2.Text = "Ask yourself what is holding you back or leading you to act against your own needs. Looking at the situation honestly can help you gradually take control of your choices."
+            TextBox2.Text = "A situation may require you to acknowledge what is no longer working. Facing the facts and accepting needed changes can help you rebuild on stronger foundations."
         ElseIf nbr2 = 18 Then
             Présent.Image = My.Resources._17
-            TextBox2.Text = "A situation may require you to acknowledge what is no longer working. Facing the facts and accepting needed changes can help you rebuild on stronger foundations."
+            TextBox2.Text = "This is a time to trust your potential and reconnect with what inspires you. Keep moving steadily; each small step can help you regain your momentum."
         ElseIf nbr2 = 19 Then
             Présent.Image = My.Resources._18
-            TextBox2.Text = "This is a time to trust your potential and reconnect with what inspires you. Keep moving steadily; each small step can help you regain your momentum."
+            TextBox2.Text = "Things may not be as clear as they seem. Avoid jumping to conclusions, and try to get the information you need before taking action."
         ElseIf nbr2 = 20 Then
             Présent.Image = My.Resources._19
-            TextBox2.Text = "Things may not be as clear as they seem. Avoid jumping to conclusions, and try to get the information you need before taking action."
+            TextBox2.Text = "You may be entering a time of clarity, energy, and connection. Share your successes with the people who matter to you, and allow yourself to enjoy the present moment."
         ElseIf nbr2 = 21 Then
             Présent.Image = My.Resources._20
-            TextBox2.Text = "You may be entering a time of clarity, energy, and connection. Share your successes with the people who matter to you, and allow yourself to enjoy the present moment."
+            TextBox2.Text = "You are at a point where it is important to reflect on your journey. Listen to what is calling you to change, and choose a direction that better reflects who you are now."
         ElseIf nbr2 = 22 Then
             Présent.Image = My.Resources._21
-            TextBox2.Text = "You are at a point where it is important to reflect on your journey. Listen to what is calling you to change, and choose a direction that better reflects who you are now."
+            TextBox2.Text = "You are reaching the end of an important stage, and your efforts are coming together. Take time to recognize how far you have come before you turn to what comes next."
 
 
         End If
@@ -235,19 +235,19 @@ Public Class Form1
             TextBox3.Text = "An important change may lead you to rethink your plans. It can also create the chance to build something more stable and true to who you are."
         ElseIf nbr3 = 18 Then
             Futur.Image = My.Resources._17
-            TextBox3.Text = "Hope helped you find your footing again after an uncertain period. Even when things moved slowly, you were able to see a more encouraging direction."
+            TextBox3.Text = "A brighter period may be ahead. A dream or project you have held onto could come back to life and give you renewed hope."
         ElseIf nbr3 = 19 Then
             Futur.Image = My.Resources._18
-            TextBox3.Text = "A brighter period may be ahead. A dream or project you have held onto could come back to life and give you renewed hope."
+            TextBox3.Text = "Uncertainty should gradually begin to lift. By checking the facts and listening to your intuition, you will see more clearly which direction to take."
         ElseIf nbr3 = 20 Then
             Futur.Image = My.Resources._19
-            TextBox3.Text = "Uncertainty should gradually begin to lift. By checking the facts and listening to your intuition, you will see more clearly which direction to take."
+            TextBox3.Text = "Good news or a success may soon brighten your path. The effort you have put in could finally be recognized and bring you well-earned happiness."
         ElseIf nbr3 = 21 Then
             Futur.Image = My.Resources._20
-            TextBox3.Text = "Good news or a success may soon brighten your path. The effort you have put in could finally be recognized and bring you well-earned happiness."
+            TextBox3.Text = "A new opportunity may give you the chance to begin again with a better understanding of yourself. By learning from the past, you can enter this next chapter with greater confidence."
         ElseIf nbr3 = 22 Then
             Futur.Image = My.Resources._21
-            TextBox3.Text = "A new opportunity may give you the chance to begin again with a better understanding of yourself. By learning from the past, you can enter this next chapter with greater confidence."
+            TextBox3.Text = "You will complete an important cycle and see your efforts come together. This achievement will open the way to a new stage that you can begin with a sense of fulfillment."
 
         End If
         ' Shrinks the caption font from 26.25 to 16 points so the longer closing message fits the
