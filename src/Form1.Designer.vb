@@ -54,7 +54,7 @@ Partial Class Form1
         ' 
         Présent.Dock = DockStyle.Fill
         Présent.Image = My.Resources.Resources.Derrière
-        Présent.Location = New Point(826, 88)
+        Présent.Location = New Point(435, 88)
         Présent.Name = "Présent"
         Présent.Size = New Size(365, 485)
         Présent.SizeMode = PictureBoxSizeMode.Zoom
@@ -65,7 +65,7 @@ Partial Class Form1
         ' 
         Futur.Dock = DockStyle.Fill
         Futur.Image = My.Resources.Resources.Derrière
-        Futur.Location = New Point(435, 88)
+        Futur.Location = New Point(826, 88)
         Futur.Name = "Futur"
         Futur.Size = New Size(365, 485)
         Futur.SizeMode = PictureBoxSizeMode.Zoom
